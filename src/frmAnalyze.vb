@@ -81,7 +81,7 @@ Public Class frmAnalyze
     End Sub
 
     'If the old log file exists show the old logs button.
-    Private Sub frmAnalyze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAnalyze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This path must match the one used by save and delete, or the menu item will not
             ' reflect the real log.
