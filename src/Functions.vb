@@ -48,9 +48,8 @@ Module Functions
         Dim sha1Obj As New System.Security.Cryptography.SHA1CryptoServiceProvider
         Dim bytesToHash() As Byte
 
-        ' ASCII encoding turns every non-ASCII character into "?", so such strings can share a
-        ' digest.
-        bytesToHash = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        ' UTF-8 keeps each character distinct and gives ASCII text its ASCII bytes.
+        bytesToHash = System.Text.Encoding.UTF8.GetBytes(strToHash)
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
 
         Dim x As String = ""
@@ -62,9 +61,9 @@ Module Functions
     End Function
     Public Function SHA256_Encrypt(ByVal Txt As String) As String
         Dim managed As SHA256Managed = New SHA256Managed
-        Dim ASCII As ASCIIEncoding = New ASCIIEncoding
-        ' Same ASCII conversion as getSHA1Hash.
-        Dim Hash() As Byte = managed.ComputeHash(ASCII.GetBytes(Txt))
+        Dim UTF8 As UTF8Encoding = New UTF8Encoding
+        ' Same UTF-8 conversion as getSHA1Hash.
+        Dim Hash() As Byte = managed.ComputeHash(UTF8.GetBytes(Txt))
         Dim stringBuilder As StringBuilder = New StringBuilder(Hash.Length * 2)
         For i As Integer = 0 To Hash.Length - 1
             ' Hex drops leading zeros, so "0" is prefixed and the last two characters kept: 10
@@ -76,24 +75,27 @@ Module Functions
     Public Function ReturnIcon(ByVal Path As String, ByVal Index As Integer, Optional ByVal small As Boolean = False) As Icon
 
         'Workaround for icon
-        Dim icon_large As Integer
-        Dim icon_small As Integer
+        Dim icon_large As IntPtr
+        Dim icon_small As IntPtr
 
         'Get icon
         ExtractIcon(Path, Index, icon_large, icon_small, 1)
 
         'If no icon at the given index, try index 0
-        If icon_large = 0 Then
+        If icon_large = IntPtr.Zero Then
             ExtractIcon(Path, 0, icon_large, icon_small, 1)
         End If
 
         'If icon found return icon
-        If icon_large <> 0 Then
+        If icon_large <> IntPtr.Zero Then
+            ' The copy owns its own handle, so both extracted handles are destroyed.
             If small = False Then
-                Return Icon.FromHandle(icon_large)
+                ReturnIcon = Icon.FromHandle(icon_large).Clone
             Else
-                Return Icon.FromHandle(icon_small)
+                ReturnIcon = Icon.FromHandle(icon_small).Clone
             End If
+            DestroyIcon(icon_large)
+            DestroyIcon(icon_small)
         Else
             'If no icon found, return no icon == null sort of
             Return Nothing
@@ -104,6 +106,7 @@ Module Functions
     ''' </summary>
     Public Declare Function ExtractIcon Lib "shell32.dll" _
    Alias "ExtractIconExA" (ByVal lpszFile As String, _
-   ByVal nIconIndex As Integer, ByRef phiconLarge As Integer, _
-   ByRef phiconSmall As Integer, ByVal nIcons As Integer) As Integer
+   ByVal nIconIndex As Integer, ByRef phiconLarge As IntPtr, _
+   ByRef phiconSmall As IntPtr, ByVal nIcons As Integer) As Integer
+    Public Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 End Module

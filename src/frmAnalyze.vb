@@ -48,12 +48,12 @@ Public Class frmAnalyze
 
             If (File.GetAttributes(path) And FileAttributes.Hidden) = FileAttributes.Hidden Then
                 ' Hidden is tested first, so a file that is both hidden and read-only shows only
-                ' "Hidden". If no branch matches, the box keeps the text from the previous file.
+                ' "Hidden". Any other file, such as one with only the archive attribute, is "Normal".
                 txtAttribute.Text = "Hidden"
             ElseIf (File.GetAttributes(path) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly Then
                 txtAttribute.Text = "Read Only"
 
-            ElseIf (File.GetAttributes(path) And FileAttributes.Normal) = FileAttributes.Normal Then
+            Else
                 txtAttribute.Text = "Normal"
             End If
 
@@ -119,7 +119,7 @@ Public Class frmAnalyze
             ElseIf (File.GetAttributes(path) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly Then
                 txtAttribute.Text = "Read Only"
 
-            ElseIf (File.GetAttributes(path) And FileAttributes.Normal) = FileAttributes.Normal Then
+            Else
                 txtAttribute.Text = "Normal"
             End If
 
@@ -138,12 +138,14 @@ Public Class frmAnalyze
             Catch ex As Exception
 
             End Try
-        Catch ex As Exception
-            ' Any failure in the block above shows this message and closes the form, whatever the
-            ' cause.
+        Catch ex As IOException When ex.HResult = &H80070020
+            ' Only a sharing violation means the file is in use; it shows this message and closes
+            ' the form.
             MsgBox("Could not analyze the file as it is in use by another program.")
             'Gracefully exit with the bad program.
             Me.Close()
+        Catch ex As Exception
+            MsgBox("Could not analyze the file. " & ex.Message)
         End Try
     End Sub
 

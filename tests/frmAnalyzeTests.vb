@@ -76,8 +76,8 @@ Public Class frmAnalyzeTests
         Assert.Equal(Sample, Form.txtPath.Text)
         Assert.Equal("6f5902ac237024bdd0c176cb93063dc4", Form.txtMD5.Text)
         ' SHA1 and SHA256 are taken of the path's text, as the code computes them.
-        Assert.Equal(Hex(SHA1.Create().ComputeHash(Encoding.ASCII.GetBytes(Sample))).ToLower(), Form.txtShA1.Text)
-        Assert.Equal(Hex(SHA256.Create().ComputeHash(Encoding.ASCII.GetBytes(Sample))), Form.txtSHA256.Text)
+        Assert.Equal(Hex(SHA1.Create().ComputeHash(Encoding.UTF8.GetBytes(Sample))).ToLower(), Form.txtShA1.Text)
+        Assert.Equal(Hex(SHA256.Create().ComputeHash(Encoding.UTF8.GetBytes(Sample))), Form.txtSHA256.Text)
         Assert.Equal("12", Form.txtSize.Text)
         Assert.Equal((12 / 1024).ToString(), Form.txtSizeKB.Text)
         Assert.Equal("Normal", Form.txtAttribute.Text)
@@ -88,17 +88,24 @@ Public Class frmAnalyzeTests
     End Sub
 
     <Fact>
-    Public Sub Browse_NamesHiddenBeforeReadOnly()
+    Public Sub Browse_NamesHiddenBeforeReadOnly_AndAnyOtherFileNormal()
         Dim hidden As String = Path.Combine(Path.GetTempPath(), ".FileAnalyzrHidden")
+        Dim link As String = Path.Combine(Path.GetTempPath(), "FileAnalyzrLink")
         File.WriteAllText(hidden, "")
         File.SetAttributes(hidden, FileAttributes.ReadOnly)
+        Process.Start("ln", "-sf " & hidden & " " & link).WaitForExit()
         File.SetAttributes(Sample, FileAttributes.ReadOnly)
         Try
             Browse(Sample)
             Assert.Equal("Read Only", Form.txtAttribute.Text)
             Browse(hidden)
             Assert.Equal("Hidden", Form.txtAttribute.Text)
+            ' Mono gives a link to a file ReparsePoint alone, as Windows gives most files Archive alone.
+            File.SetAttributes(hidden, FileAttributes.Normal)
+            Browse(link)
+            Assert.Equal("Normal", Form.txtAttribute.Text)
         Finally
+            File.Delete(link)
             File.Delete(hidden)
         End Try
     End Sub
@@ -115,10 +122,15 @@ Public Class frmAnalyzeTests
     End Sub
 
     <Fact>
-    Public Sub AnalysisTask_WithNoPath_SaysSoAndCloses()
-        Dim said As List(Of String) = Answer(Sub() Form.analysisTask.PerformClick())
+    Public Sub AnalysisTask_SaysWhyItFails_AndClosesOnlyOnAFileInUse()
+        Dim said As String = Assert.Single(Answer(Sub() Form.analysisTask.PerformClick()))
+        Assert.StartsWith("Could not analyze the file. ", said)
+        Assert.False(Form.IsDisposed)
 
-        Assert.Equal({"Could not analyze the file as it is in use by another program."}, said)
+        Browse(Sample)
+        Using held As New FileStream(Sample, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.Equal({"Could not analyze the file as it is in use by another program."}, Answer(Sub() Form.analysisTask.PerformClick()))
+        End Using
         Assert.True(Form.IsDisposed)
     End Sub
 
