@@ -224,7 +224,7 @@ Public Class frmAnalyze
     Private x As Integer
     Private y As Integer
 
-    Private Sub Panel5_Down(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
+    Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
         Me.doDrag = True
         ' Stores the cursor's offset from the form's corner so the window keeps the same grip
         ' point while dragging. For example, with Left at 100 and the cursor at X 130, x is 30;
@@ -233,14 +233,14 @@ Public Class frmAnalyze
         Me.y = Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub Panel4_Move(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
+    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
         If Me.doDrag Then
             Me.Top = Cursor.Position.Y - y
             Me.Left = Cursor.Position.X - x
         End If
     End Sub
 
-    Private Sub Panel4_Drop(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
+    Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
         Me.doDrag = False
     End Sub
 
