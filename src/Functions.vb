@@ -25,7 +25,7 @@ Module Functions
             sb.Append(arrInput(i).ToString("X2"))
         Next
 
-        ' Lower case, like getSHA1Hash but unlike SHA256_Encrypt.
+        ' Lower case, like getSHA1Hash but unlike getSHA256Hash.
         Return sb.ToString().ToLower
     End Function
     Public Function GetSize(ByVal filename As String) As Double
@@ -59,7 +59,7 @@ Module Functions
         Next
         Return x
     End Function
-    Public Function SHA256_Encrypt(ByVal Txt As String) As String
+    Public Function getSHA256Hash(ByVal Txt As String) As String
         Dim managed As SHA256Managed = New SHA256Managed
         Dim UTF8 As UTF8Encoding = New UTF8Encoding
         ' Same UTF-8 conversion as getSHA1Hash.

@@ -40,7 +40,7 @@ Public Class frmAnalyze
             'Text boxes populated
             txtMD5.Text = Functions.MD5CalcFile(path)
             txtShA1.Text = Functions.getSHA1Hash(path)
-            txtSHA256.Text = Functions.SHA256_Encrypt(path)
+            txtSHA256.Text = Functions.getSHA256Hash(path)
             txtSize.Text = Functions.GetSize(path)
             txtSizeKB.Text = Functions.GetSizeKB(path)
 
@@ -108,7 +108,7 @@ Public Class frmAnalyze
             'Text boxes populated
             txtMD5.Text = Functions.MD5CalcFile(path)
             txtShA1.Text = Functions.getSHA1Hash(path)
-            txtSHA256.Text = Functions.SHA256_Encrypt(path)
+            txtSHA256.Text = Functions.getSHA256Hash(path)
             txtSize.Text = Functions.GetSize(path)
             txtSizeKB.Text = Functions.GetSizeKB(path)
 
