@@ -79,11 +79,11 @@ Module Functions
         Dim icon_small As IntPtr
 
         'Get icon
-        ExtractIcon(Path, Index, icon_large, icon_small, 1)
+        ExtractIconEx(Path, Index, icon_large, icon_small, 1)
 
         'If no icon at the given index, try index 0
         If icon_large = IntPtr.Zero Then
-            ExtractIcon(Path, 0, icon_large, icon_small, 1)
+            ExtractIconEx(Path, 0, icon_large, icon_small, 1)
         End If
 
         'If icon found return icon
@@ -104,7 +104,7 @@ Module Functions
     ''' <summary>
     ''' ExtractIconExA is the ANSI variant, so the path is passed as an ANSI string.
     ''' </summary>
-    Public Declare Function ExtractIcon Lib "shell32.dll" _
+    Public Declare Function ExtractIconEx Lib "shell32.dll" _
    Alias "ExtractIconExA" (ByVal lpszFile As String, _
    ByVal nIconIndex As Integer, ByRef phiconLarge As IntPtr, _
    ByRef phiconSmall As IntPtr, ByVal nIcons As Integer) As Integer
