@@ -57,17 +57,11 @@ Public Class frmAnalyze
                 txtAttribute.Text = "Normal"
             End If
 
-            Dim LastAccessTimeAccess As DateTime
-            LastAccessTimeAccess = File.GetLastAccessTime(path)
             ' The DateTime becomes text in the current culture's format, and the log lines copy
             ' these boxes, so the logged dates use the same format.
-            txtAccess.Text = LastAccessTimeAccess
-            Dim DateTimeCreate As DateTime
-            DateTimeCreate = File.GetCreationTime(path)
-            txtCreate.Text = DateTimeCreate
-            Dim Written As DateTime
-            Written = File.GetLastWriteTime(path)
-            txtWritten.Text = Written
+            txtAccess.Text = File.GetLastAccessTime(path)
+            txtCreate.Text = File.GetCreationTime(path)
+            txtWritten.Text = File.GetLastWriteTime(path)
             ' The picture was cleared above, so a failed icon load leaves it empty rather than
             ' showing the previous file's icon.
             Try
@@ -123,15 +117,9 @@ Public Class frmAnalyze
                 txtAttribute.Text = "Normal"
             End If
 
-            Dim LastAccessTimeAccess As DateTime
-            LastAccessTimeAccess = File.GetLastAccessTime(path)
-            txtAccess.Text = LastAccessTimeAccess
-            Dim DateTimeCreate As DateTime
-            DateTimeCreate = File.GetCreationTime(path)
-            txtCreate.Text = DateTimeCreate
-            Dim Written As DateTime
-            Written = File.GetLastWriteTime(path)
-            txtWritten.Text = Written
+            txtAccess.Text = File.GetLastAccessTime(path)
+            txtCreate.Text = File.GetCreationTime(path)
+            txtWritten.Text = File.GetLastWriteTime(path)
             Try
                 'This needs to be wrapped in a try catch because if it cannot load the icon the program will crash
                 PictureBox3.Image = ReturnIcon(txtPath.Text, 0, False).ToBitmap
